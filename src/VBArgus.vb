@@ -22,6 +22,7 @@ Friend Class VBArgus
         With CommonDialogOpen
             .Title = "Choose a configuration file"
             .Filter = "Config Files (*.cfg)|*.cfg|All Files (*.*)|*.*"
+            .FileName = ""
             .ShowDialog()
 
             ' An empty name leaves the box unchanged.
@@ -153,6 +154,7 @@ Friend Class VBArgus
         With CommonDialogOpen
             .Title = "Choose a PDF to process"
             .Filter = "PDF Files (*.pdf)|*.pdf|All Files (*.*)|*.*"
+            .FileName = ""
             .ShowDialog()
 
             ' An empty name leaves the PDF box unchanged.
