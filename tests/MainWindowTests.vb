@@ -47,9 +47,10 @@ Public Class MainWindowTests
         main.configBrowse.PerformClick()
         Assert.Equal(config, main.configBox.Text)
 
+        Dim before As String = main.pdfTextBox.Text
         AnswerNextDialog("Cancel")
         main.pdfBrowseButton.PerformClick()
-        Assert.Equal("romeo.pdf", main.pdfTextBox.Text)
+        Assert.Equal(before, main.pdfTextBox.Text)
 
         Dim pdf As String = IO.Path.GetTempFileName()
         AnswerNextDialog("Open", pdf)
