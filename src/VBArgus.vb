@@ -90,11 +90,6 @@ Friend Class VBArgus
         fuelGauge.Width = 0
         fuelGauge.Visible = True
 
-        ' tell the GC not to clobber the callback functions
-        GC.KeepAlive(argusCancel)
-        GC.KeepAlive(argusMessage)
-        GC.KeepAlive(argusGauge)
-
         ' load the document
         docHandle = ArgusSDK.icnArgusDocCreate(argusObject, pdfTextBox.Text)
         ' A zero handle means the PDF could not be opened. The engine already exists and is
@@ -143,6 +138,11 @@ Friend Class VBArgus
         ' kill the argus object
         ArgusSDK.icnDocDestroy(docHandle)
         ArgusSDK.icnArgusDestroy(argusObject)
+
+        ' tell the GC not to clobber the callback functions while the engine held them
+        GC.KeepAlive(argusCancel)
+        GC.KeepAlive(argusMessage)
+        GC.KeepAlive(argusGauge)
 
         VersionMessage.Text = "Complete"
         fuelGauge.Visible = False
@@ -213,11 +213,6 @@ Friend Class VBArgus
         fuelGauge.Width = 0
         fuelGauge.Visible = True
 
-        ' tell the GC not to clobber the callback function
-        GC.KeepAlive((argusCancel))
-        GC.KeepAlive((argusMessage))
-        GC.KeepAlive((argusGauge))
-
         ' carry on
         retval = ArgusSDK.icnArgusExtract(argusObject, pdfTextBox.Text, CShort(fromPageTextBox.Text) - 1, CShort(toPageTextBox.Text) - 1)
 
@@ -229,6 +224,11 @@ Friend Class VBArgus
 
         ' REMEMBER TO DESTROY THE ARGUS OBJECT
         ArgusSDK.icnArgusDestroy(argusObject)
+
+        ' tell the GC not to clobber the callback function while the engine held it
+        GC.KeepAlive((argusCancel))
+        GC.KeepAlive((argusMessage))
+        GC.KeepAlive((argusGauge))
 
         VersionMessage.Text = "Complete"
         fuelGauge.Visible = False
