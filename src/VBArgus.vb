@@ -60,6 +60,12 @@ Friend Class VBArgus
 
         Dim counter As Int16
 
+        ' The boxes hold 1-based page numbers and the engine takes 0-based indexes, so "1" to "99"
+        ' becomes 0 to 98. Both boxes must hold numbers, or CShort raises an exception before
+        ' the engine or the document exists.
+        firstPage = CShort(fromPageTextBox.Text) - 1
+        lastPage = CShort(toPageTextBox.Text) - 1
+
         '  start the engine
         argusObject = ArgusSDK.icnArgusCreate()
         ' A zero handle means the engine did not start, so there is nothing to destroy.
@@ -100,10 +106,6 @@ Friend Class VBArgus
             Exit Sub
         End If
 
-        ' The boxes hold 1-based page numbers and the engine takes 0-based indexes, so "1" to "99"
-        ' becomes 0 to 98. Both boxes must hold numbers, or CShort raises an exception.
-        firstPage = CShort(fromPageTextBox.Text) - 1
-        lastPage = CShort(toPageTextBox.Text) - 1
         pageCount = ArgusSDK.icnDocGetPageCount(docHandle)
         ' Keeps the last index inside the document. For a 10-page PDF, "99" gives 98, which
         ' becomes 9.
@@ -177,6 +179,13 @@ Friend Class VBArgus
 
         Dim argusObject As Integer
         Dim retval As Int16
+        Dim firstPage As Int16
+        Dim lastPage As Int16
+
+        ' The boxes are read first, so one that does not hold a number stops here with no engine
+        ' to release.
+        firstPage = CShort(fromPageTextBox.Text) - 1
+        lastPage = CShort(toPageTextBox.Text) - 1
 
         ' start the engine
         argusObject = ArgusSDK.icnArgusCreate()
@@ -191,6 +200,7 @@ Friend Class VBArgus
         retval = ArgusSDK.icnArgusLoadConfig(argusObject, configBox.Text)
         If retval Then
             showArgusError("Loading Config '" & configBox.Text & "'")
+            ArgusSDK.icnArgusDestroy(argusObject)
             Exit Sub
         End If
 
@@ -214,11 +224,12 @@ Friend Class VBArgus
         fuelGauge.Visible = True
 
         ' carry on
-        retval = ArgusSDK.icnArgusExtract(argusObject, pdfTextBox.Text, CShort(fromPageTextBox.Text) - 1, CShort(toPageTextBox.Text) - 1)
+        retval = ArgusSDK.icnArgusExtract(argusObject, pdfTextBox.Text, firstPage, lastPage)
 
         ' The range was passed as 0-based indexes, as in the memory path.
         If retval <> 0 Then
             showArgusError("Processing Document")
+            ArgusSDK.icnArgusDestroy(argusObject)
             Exit Sub
         End If
 
