@@ -37,8 +37,10 @@ Friend Class VBArgus
 	End Sub
 	
     Private Sub configBrowseButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles configBrowseButton.Click
-        FolderBrowserDialog1.ShowDialog()
-        outputTextBox.Text = FolderBrowserDialog1.SelectedPath
+        ' A cancelled dialog leaves the box unchanged.
+        If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            outputTextBox.Text = FolderBrowserDialog1.SelectedPath
+        End If
 	End Sub
 	
     Private Sub memoryProcess_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles memoryProcess.Click

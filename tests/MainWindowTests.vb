@@ -59,12 +59,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub OutputFolderBrowseFillsItsBox()
+    Public Sub OutputFolderBrowseFillsItsBoxAndCancelLeavesIt()
         Dim main As VBArgus = My.Forms.VBArgus
         Dim folder As String = IO.Path.GetTempPath().TrimEnd("/"c)
         main.FolderBrowserDialog1.SelectedPath = folder
         AnswerNextDialog("OK")
         main.configBrowseButton.PerformClick()
         Assert.Equal(folder, main.outputTextBox.Text)
+
+        main.outputTextBox.Text = "typed"
+        AnswerNextDialog("Cancel")
+        main.configBrowseButton.PerformClick()
+        Assert.Equal("typed", main.outputTextBox.Text)
     End Sub
 End Class
