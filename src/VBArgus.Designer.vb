@@ -29,7 +29,7 @@ Partial Class VBArgus
         Me.configBox = New System.Windows.Forms.TextBox
         Me.CommonDialogOpen = New System.Windows.Forms.OpenFileDialog
         Me.processButton = New System.Windows.Forms.Button
-        Me.configBrowseButton = New System.Windows.Forms.Button
+        Me.outputBrowseButton = New System.Windows.Forms.Button
         Me.pdfBrowseButton = New System.Windows.Forms.Button
         Me.toPageTextBox = New System.Windows.Forms.TextBox
         Me.fromPageTextBox = New System.Windows.Forms.TextBox
@@ -134,18 +134,18 @@ Partial Class VBArgus
         Me.processButton.Text = "File Based"
         Me.processButton.UseVisualStyleBackColor = False
         '
-        'configBrowseButton
+        'outputBrowseButton
         '
-        Me.configBrowseButton.BackColor = System.Drawing.SystemColors.Control
-        Me.configBrowseButton.Cursor = System.Windows.Forms.Cursors.Default
-        Me.configBrowseButton.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.configBrowseButton.Location = New System.Drawing.Point(304, 133)
-        Me.configBrowseButton.Name = "configBrowseButton"
-        Me.configBrowseButton.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.configBrowseButton.Size = New System.Drawing.Size(96, 25)
-        Me.configBrowseButton.TabIndex = 11
-        Me.configBrowseButton.Text = "Browse..."
-        Me.configBrowseButton.UseVisualStyleBackColor = False
+        Me.outputBrowseButton.BackColor = System.Drawing.SystemColors.Control
+        Me.outputBrowseButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.outputBrowseButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.outputBrowseButton.Location = New System.Drawing.Point(304, 133)
+        Me.outputBrowseButton.Name = "outputBrowseButton"
+        Me.outputBrowseButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.outputBrowseButton.Size = New System.Drawing.Size(96, 25)
+        Me.outputBrowseButton.TabIndex = 11
+        Me.outputBrowseButton.Text = "Browse..."
+        Me.outputBrowseButton.UseVisualStyleBackColor = False
         '
         'pdfBrowseButton
         '
@@ -402,7 +402,7 @@ Partial Class VBArgus
         Me.Controls.Add(Me.configBrowse)
         Me.Controls.Add(Me.configBox)
         Me.Controls.Add(Me.processButton)
-        Me.Controls.Add(Me.configBrowseButton)
+        Me.Controls.Add(Me.outputBrowseButton)
         Me.Controls.Add(Me.pdfBrowseButton)
         Me.Controls.Add(Me.toPageTextBox)
         Me.Controls.Add(Me.fromPageTextBox)
@@ -439,7 +439,7 @@ Partial Class VBArgus
     Public WithEvents configBrowse As System.Windows.Forms.Button
     Public WithEvents configBox As System.Windows.Forms.TextBox
     Public WithEvents processButton As System.Windows.Forms.Button
-    Public WithEvents configBrowseButton As System.Windows.Forms.Button
+    Public WithEvents outputBrowseButton As System.Windows.Forms.Button
     Public WithEvents pdfBrowseButton As System.Windows.Forms.Button
     Public WithEvents toPageTextBox As System.Windows.Forms.TextBox
     Public WithEvents fromPageTextBox As System.Windows.Forms.TextBox

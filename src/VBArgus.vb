@@ -36,7 +36,7 @@ Friend Class VBArgus
 
 	End Sub
 	
-    Private Sub configBrowseButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles configBrowseButton.Click
+    Private Sub outputBrowseButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles outputBrowseButton.Click
         ' A cancelled dialog leaves the box unchanged.
         If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             outputTextBox.Text = FolderBrowserDialog1.SelectedPath

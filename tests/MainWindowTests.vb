@@ -64,12 +64,12 @@ Public Class MainWindowTests
         Dim folder As String = IO.Path.GetTempPath().TrimEnd("/"c)
         main.FolderBrowserDialog1.SelectedPath = folder
         AnswerNextDialog("OK")
-        main.configBrowseButton.PerformClick()
+        main.outputBrowseButton.PerformClick()
         Assert.Equal(folder, main.outputTextBox.Text)
 
         main.outputTextBox.Text = "typed"
         AnswerNextDialog("Cancel")
-        main.configBrowseButton.PerformClick()
+        main.outputBrowseButton.PerformClick()
         Assert.Equal("typed", main.outputTextBox.Text)
     End Sub
 End Class
