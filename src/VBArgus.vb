@@ -250,17 +250,17 @@ Friend Class VBArgus
 	 
     Sub showArgusError(ByVal errorTitle As String)
         Dim errMsg As New VB6.FixedLengthString(255)
-        Dim errorNumber As Int16
-        Dim errorNumberStd As Int16
+        Dim errorLength As Int16
+        Dim stdErrorLength As Int16
         Dim stdErrMsg As New VB6.FixedLengthString(255)
 
         ' Each call fills its 255-character buffer and returns the length actually used. Only that
         ' many characters are kept, so a return of 12 keeps the first 12.
-        errorNumber = ArgusSDK.icnErrorGetText(errMsg.Value, 255)
-        errorNumberStd = ArgusSDK.icnErrorGetStdText(stdErrMsg.Value, 255)
+        errorLength = ArgusSDK.icnErrorGetText(errMsg.Value, 255)
+        stdErrorLength = ArgusSDK.icnErrorGetStdText(stdErrMsg.Value, 255)
 
         AlertForm.Text = "Error " & errorTitle
-        AlertForm.Label1.Text = Strings.Left(stdErrMsg.Value, errorNumberStd) & ", " & Strings.Left(errMsg.Value, errorNumber)
+        AlertForm.Label1.Text = Strings.Left(stdErrMsg.Value, stdErrorLength) & ", " & Strings.Left(errMsg.Value, errorLength)
         AlertForm.Show()
 
 
@@ -270,11 +270,11 @@ Friend Class VBArgus
     Private Sub VersionButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VersionButton.Click
 
         Dim longVersion As New VB6.FixedLengthString(255)
-        Dim errorNumber As Int16
+        Dim versionLength As Int16
 
         ' The returned count trims the padded buffer to the real version text.
-        errorNumber = ArgusSDK.icnArgusGetVersion(longVersion.Value)
-        VersionMessage.Text = Strings.Left(longVersion.Value, errorNumber)
+        versionLength = ArgusSDK.icnArgusGetVersion(longVersion.Value)
+        VersionMessage.Text = Strings.Left(longVersion.Value, versionLength)
 
     End Sub
 
