@@ -238,10 +238,10 @@ Friend Class VBArgus
         ' REMEMBER TO DESTROY THE ARGUS OBJECT
         ArgusSDK.icnArgusDestroy(argusObject)
 
-        ' tell the GC not to clobber the callback function while the engine held it
-        GC.KeepAlive((argusCancel))
-        GC.KeepAlive((argusMessage))
-        GC.KeepAlive((argusGauge))
+        ' tell the GC not to clobber the callback functions while the engine held them
+        GC.KeepAlive(argusCancel)
+        GC.KeepAlive(argusMessage)
+        GC.KeepAlive(argusGauge)
 
         VersionMessage.Text = "Complete"
         fuelGauge.Visible = False
