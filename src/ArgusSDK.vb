@@ -24,7 +24,7 @@ Friend Module ArgusSDK
 	
 	Public Declare Function icnArgusCreate Lib "Argus.dll" Alias "_icnArgusCreateVB@0" () As Integer
 	Public Declare Function icnArgusLoadConfig Lib "Argus.dll" Alias "_icnArgusLoadConfigsVB@8" (ByVal vargus As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef filename As String) As Short
-	Public Declare Sub icnArgusSetProgress Lib "Argus.dll" Alias "_icnArgusSetProgressVB@16" (ByVal va As Integer, ByVal lVal As ICNProgMsg, ByVal p2 As ICNProgGauge, ByVal p3 As ICNProgCancel)
+	Public Declare Sub icnArgusSetProgress Lib "Argus.dll" Alias "_icnArgusSetProgressVB@16" (ByVal va As Integer, ByVal messageCallback As ICNProgMsg, ByVal gaugeCallback As ICNProgGauge, ByVal cancelCallback As ICNProgCancel)
 	Public Declare Function icnArgusExtract Lib "Argus.dll" Alias "_icnArgusExtractVB@16" (ByVal va As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef filename As String, ByVal startPage As Integer, ByVal endPage As Integer) As Short
 	Public Declare Sub icnArgusDestroy Lib "Argus.dll" Alias "_icnArgusDestroyVB@4" (ByVal va As Integer)
 	
@@ -36,14 +36,14 @@ Friend Module ArgusSDK
 	
 	Public Declare Function icnDocGetPageCount Lib "Argus.dll" Alias "_icnDocGetPageCountVB@4" (ByVal doc As Integer) As Short
 	Public Declare Sub icnDocDestroy Lib "Argus.dll" Alias "_icnDocDestroyVB@4" (ByVal doc As Integer)
-	Public Declare Sub icnDestroyText Lib "Argus.dll" Alias "_icnDestroyTextVB@4" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef filename As String)
+	Public Declare Sub icnDestroyText Lib "Argus.dll" Alias "_icnDestroyTextVB@4" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef text As String)
 	Public Declare Function icnErrorGetText Lib "Argus.dll" Alias "_icnErrorGetTextVB@8" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef errorText As String, ByVal buffLen As Integer) As Short
 	Public Declare Function icnErrorGetStdText Lib "Argus.dll" Alias "_icnErrorGetStdTextVB@8" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef errorText As String, ByVal buffLen As Integer) As Short
 	''' <summary>
 	''' The export name differs from the declared name; only the alias is looked up.
 	''' </summary>
 	Public Declare Function icnErrorGetCode Lib "Argus.dll" Alias "_icnArgusGetCodeVB@0" () As Short
-	Public Declare Sub ipSetUserPassword Lib "Argus.dll" Alias "_ipSetUserPasswordVB@4" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef message As String)
+	Public Declare Sub ipSetUserPassword Lib "Argus.dll" Alias "_ipSetUserPasswordVB@4" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef password As String)
 	Private Const kMaxVersion As Short = 100
 	
 	Private Const kTableUserAnnot As Short = 1
