@@ -27,7 +27,6 @@ Imports System.Drawing
 	'It can be modified using the Windows Form Designer.
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(chooseFolderDlg))
         Me.components = New System.ComponentModel.Container()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Drive1 = New Microsoft.VisualBasic.Compatibility.VB6.DriveListBox
@@ -93,7 +92,7 @@ Dim resources As System.Resources.ResourceManager = New System.Resources.Resourc
         'CancelButton_Renamed
         '
         Me.CancelButton_Renamed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton = CType(Me.CancelButton_Renamed, System.Windows.Forms.IButtonControl)
+        Me.CancelButton = Me.CancelButton_Renamed
         Me.CancelButton_Renamed.Text = "Cancel"
         Me.CancelButton_Renamed.Size = New System.Drawing.Size(81, 25)
         Me.CancelButton_Renamed.Location = New System.Drawing.Point(250, 40)
@@ -111,7 +110,7 @@ Dim resources As System.Resources.ResourceManager = New System.Resources.Resourc
         '
         Me.OKButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.OKButton.Text = "OK"
-        Me.AcceptButton = CType(Me.OKButton, System.Windows.Forms.IButtonControl)
+        Me.AcceptButton = Me.OKButton
         Me.OKButton.Size = New System.Drawing.Size(81, 25)
         Me.OKButton.Location = New System.Drawing.Point(250, 8)
         Me.OKButton.TabIndex = 0
