@@ -258,7 +258,7 @@ Partial Class VBArgus
         '
         Me.Label7.BackColor = System.Drawing.SystemColors.Control
         Me.Label7.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64)
         Me.Label7.Location = New System.Drawing.Point(103, 237)
         Me.Label7.Name = "Label7"
         Me.Label7.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -371,7 +371,7 @@ Partial Class VBArgus
         '
         'fuelGauge
         '
-        Me.fuelGauge.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.fuelGauge.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
         Me.fuelGauge.Location = New System.Drawing.Point(99, 11)
         Me.fuelGauge.Name = "fuelGauge"
         Me.fuelGauge.Size = New System.Drawing.Size(301, 44)
